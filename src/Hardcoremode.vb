@@ -26,7 +26,7 @@ Public Class Hardcoremode
 
         Else
             hp = 200
-            FileSystem.WriteLine("Error")
+            Console.WriteLine("Error")
         End If
     End Sub
 
